@@ -86,8 +86,8 @@ Namespace DevComponents.DotNetBar
 
         Friend Overrides Function CreateControl() As Control
             Dim panel As New FlowLayoutPanel With {.Name = Name, .AutoSize = True, .WrapContents = False,
-                .MinimumSize = MinimumSize, .FlowDirection = FlowDirection.LeftToRight}
-            If LayoutOrientation = eOrientation.Vertical Then panel.FlowDirection = FlowDirection.TopDown
+                .MinimumSize = MinimumSize,
+                .FlowDirection = If(LayoutOrientation = eOrientation.Vertical, FlowDirection.TopDown, FlowDirection.LeftToRight)}
             For Each item In SubItems
                 panel.Controls.Add(item.CreateControl())
             Next
